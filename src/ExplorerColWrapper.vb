@@ -350,7 +350,7 @@ Public Class ExplorerColWrapper
             Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(GetRegistryPath())
                 If String.IsNullOrEmpty(CStr(regKey.GetValue("userID", ""))) AndAlso String.IsNullOrEmpty(CStr(regKey.GetValue("userName", ""))) Then
                     Addtrace("UserID is empty. Showing frmCredentials...")
-                    Dim frmLogin = New frmCredentials()
+                    Dim frmLogin = New frmConfiguration()
 
                     If frmLogin.ShowDialog() <> DialogResult.OK Then
                         Addtrace("frmCredentials cancelled.")
@@ -474,7 +474,7 @@ Public Class ExplorerColWrapper
             Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(GetRegistryPath())
                 If String.IsNullOrEmpty(CStr(regKey.GetValue("userID", ""))) AndAlso String.IsNullOrEmpty(CStr(regKey.GetValue("userName", ""))) Then
                     Addtrace("UserID is empty. Showing frmCredentials...")
-                    Dim frmLogin = New frmCredentials()
+                    Dim frmLogin = New frmConfiguration()
 
                     If frmLogin.ShowDialog() <> DialogResult.OK Then
                         Addtrace("frmCredentials cancelled.")

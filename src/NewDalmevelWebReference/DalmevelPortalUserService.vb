@@ -176,7 +176,7 @@ Namespace NewDalmevelWebReference
             ' The endpoint comes from application settings. The assignment goes through the
             ' shadowed Url setter below, while useDefaultCredentialsSetExplicitly still holds its
             ' default of False.
-            Me.Url = Global.LanviNor.My.MySettings.Default.LanviNor_NewDalmevelWebReference_DalmevelPortalUserService
+            Me.Url = Global.LanviNor.MySettings.Default.LanviNor_NewDalmevelWebReference_DalmevelPortalUserService
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
                 Me.UseDefaultCredentials = true
                 ' This must come after the previous line. That line goes through the shadowed

@@ -1,0 +1,131 @@
+Imports System.Net
+Imports Microsoft.Win32
+Imports LanviNor.NewDalmevelWebReference
+
+''' <summary>
+''' The add-in's calls to the Dalmevel portal. A Nothing argument means the value from this
+''' object's last LogIn, else the stored settings.
+''' </summary>
+Public Class clsDalmevelWebCalls
+    Implements IDisposable
+
+    Public LastError As String = String.Empty
+    ''' <summary>
+    ''' "" when the account has no room URL; Nothing while no account was read.
+    ''' </summary>
+    Public RoomURL As String = Nothing
+    Public RoomPIN As String = String.Empty
+    Public EntityExtension As String = String.Empty
+    Public BodyText As String = String.Empty
+
+    Private _user As String
+    Private _password As String
+    Private _server As String
+    Private _entityID As String
+
+    Private Function GetService(ByVal user As String, ByVal password As String, ByVal server As String) As DalmevelPortalUserService
+        If user Is Nothing Then user = If(_user, GetUserID())
+        If password Is Nothing Then password = If(_password, GetPassword())
+        If server Is Nothing Then server = _server
+        If String.IsNullOrEmpty(server) Then
+            Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(GetRegistryPath())
+                server = regKey.GetValue("ServerActual", "").ToString()
+            End Using
+        End If
+        If String.IsNullOrEmpty(server) Then server = Nothing
+
+        Dim service As New DalmevelPortalUserService()
+        service.Url = GetServerURL(server)
+        service.Credentials = New NetworkCredential(user, password)
+        service.PreAuthenticate = True
+        Return service
+    End Function
+
+    Private Sub SetLastError(ByVal ex As Exception)
+        Addtrace("Exception in clsDalmevelWebCalls: " & ex.ToString())
+        Dim webEx As WebException = TryCast(ex, WebException)
+        If webEx IsNot Nothing AndAlso TypeOf webEx.Response Is HttpWebResponse AndAlso CType(webEx.Response, HttpWebResponse).StatusCode = HttpStatusCode.Unauthorized Then
+            LastError = "Authentication failed. Please check your user name and password."
+        ElseIf webEx IsNot Nothing Then
+            LastError = "The Dalmevel portal could not be reached. Please check the server address."
+        Else
+            LastError = ex.Message
+        End If
+    End Sub
+
+    Public Function LogIn(ByVal user As String, ByVal password As String, ByRef server As String) As Boolean
+        Addtrace("Entering LogIn")
+        Try
+            Dim service As DalmevelPortalUserService = GetService(user, password, server)
+            service.logIn(New LogInRequest())
+            server = service.Url
+            _user = user
+            _password = password
+            _server = server
+            Return True
+        Catch ex As Exception
+            SetLastError(ex)
+            Return False
+        Finally
+            Addtrace("Exiting LogIn")
+        End Try
+    End Function
+
+    Public Function HasScheduledRoomFeature(ByVal user As String, ByVal password As String, ByVal server As String) As Boolean
+        Try
+            For Each feature As PortalFeature In GetService(user, password, server).getPortalFeatures(Nothing)
+                If feature.name = "ScheduledRoom" Then Return feature.enable
+            Next
+        Catch ex As Exception
+            SetLastError(ex)
+        End Try
+        Return False
+    End Function
+
+    Public Function GetAccountInfo(ByVal user As String, ByVal password As String, ByVal server As String) As Boolean
+        Try
+            Dim account As Entity = GetService(user, password, server).myAccount(New MyAccountRequest()).Entity
+            _entityID = account.entityID
+            EntityExtension = If(account.extension, "")
+            RoomURL = If(account.RoomMode.roomURL, "")
+            RoomPIN = If(account.RoomMode.roomPIN, "")
+            Return True
+        Catch ex As Exception
+            SetLastError(ex)
+            Return False
+        End Try
+    End Function
+
+    Public Sub CreateRoomURL()
+        Try
+            GetService(Nothing, Nothing, Nothing).createRoomURL(New CreateRoomURLRequest() With {.roomID = _entityID})
+        Catch ex As Exception
+            SetLastError(ex)
+        End Try
+    End Sub
+
+    Public Function GetMeetingBody() As Boolean
+        Try
+            BodyText = GetService(Nothing, Nothing, Nothing).getInviteContent(New GetInviteContentRequest() With {.roomID = _entityID}).content
+            Return True
+        Catch ex As Exception
+            SetLastError(ex)
+            Return False
+        End Try
+    End Function
+
+    Public Function CreateScheduledRoom(ByVal addPIN As Boolean) As Boolean
+        Try
+            BodyText = GetService(Nothing, Nothing, Nothing).createScheduledRoom(New CreateScheduledRoomRequest() With {.setPIN = addPIN}).inviteContent
+            Return True
+        Catch ex As Exception
+            SetLastError(ex)
+            Return False
+        End Try
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _password = Nothing
+    End Sub
+
+End Class
