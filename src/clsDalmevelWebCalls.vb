@@ -28,9 +28,7 @@ Public Class clsDalmevelWebCalls
         If password Is Nothing Then password = If(_password, GetPassword())
         If server Is Nothing Then server = _server
         If String.IsNullOrEmpty(server) Then
-            Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(GetRegistryPath())
-                server = regKey.GetValue("ServerActual", "").ToString()
-            End Using
+            server = Registry.CurrentUser.CreateSubKey(GetRegistryPath()).GetValue("ServerActual", "").ToString()
         End If
         If String.IsNullOrEmpty(server) Then server = Nothing
 

@@ -28,10 +28,12 @@ Public Module mdlDalmevel
         Return "Software\LanviNor\Dalmevel Extension for Microsoft Outlook"
     End Function
 
+    ''' <summary>
+    ''' The key is left open: callers may hold it open around this call, and under Mono closing one
+    ''' handle of a key closes them all.
+    ''' </summary>
     Private Function GetSetting(ByVal name As String) As String
-        Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(GetRegistryPath())
-            Return CStr(regKey.GetValue(name, ""))
-        End Using
+        Return CStr(Registry.CurrentUser.CreateSubKey(GetRegistryPath()).GetValue(name, ""))
     End Function
 
     ''' <summary>
