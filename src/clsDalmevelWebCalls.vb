@@ -22,6 +22,10 @@ Public Class clsDalmevelWebCalls
     Private _password As String
     Private _server As String
     Private _entityID As String
+    ''' <summary>
+    ''' Credentials for the web proxy: the saved ones, else those the user entered when it asked.
+    ''' </summary>
+    Private _proxyCredentials As NetworkCredential
 
     Private Function GetService(ByVal user As String, ByVal password As String, ByVal server As String) As DalmevelPortalUserService
         If user Is Nothing Then user = If(_user, GetUserID())
@@ -36,15 +40,43 @@ Public Class clsDalmevelWebCalls
         service.Url = GetServerURL(server)
         service.Credentials = New NetworkCredential(user, password)
         service.PreAuthenticate = True
+        ' The calls go through the system's web proxy.
+        service.Proxy = WebRequest.DefaultWebProxy
+        If _proxyCredentials Is Nothing AndAlso GetProxyUserID() <> "" Then _proxyCredentials = New NetworkCredential(GetProxyUserID(), GetProxyPassword())
+        If service.Proxy IsNot Nothing AndAlso _proxyCredentials IsNot Nothing Then service.Proxy.Credentials = _proxyCredentials
         Return service
+    End Function
+
+    Private Shared Function StatusOf(ByVal ex As Exception) As HttpStatusCode
+        Dim webEx As WebException = TryCast(ex, WebException)
+        If webEx IsNot Nothing AndAlso TypeOf webEx.Response Is HttpWebResponse Then Return CType(webEx.Response, HttpWebResponse).StatusCode
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Runs a portal call. When the web proxy asks for authentication, frmProxyCredentials asks
+    ''' the user and the call goes once more with what was entered; Cancel fails the call.
+    ''' </summary>
+    Private Function CallPortal(Of T)(ByVal portalCall As Func(Of T)) As T
+        Try
+            Return portalCall()
+        Catch ex As WebException When StatusOf(ex) = HttpStatusCode.ProxyAuthenticationRequired
+            Addtrace("The web proxy asks for credentials")
+            Using frm As New frmProxyCredentials()
+                If frm.ShowDialog() <> DialogResult.OK Then Throw
+                _proxyCredentials = New NetworkCredential(frm.txtUser.Text.Trim(), frm.txtPassword.Text.Trim())
+            End Using
+            Return portalCall()
+        End Try
     End Function
 
     Private Sub SetLastError(ByVal ex As Exception)
         Addtrace("Exception in clsDalmevelWebCalls: " & ex.ToString())
-        Dim webEx As WebException = TryCast(ex, WebException)
-        If webEx IsNot Nothing AndAlso TypeOf webEx.Response Is HttpWebResponse AndAlso CType(webEx.Response, HttpWebResponse).StatusCode = HttpStatusCode.Unauthorized Then
+        If StatusOf(ex) = HttpStatusCode.Unauthorized Then
             LastError = "Authentication failed. Please check your user name and password."
-        ElseIf webEx IsNot Nothing Then
+        ElseIf StatusOf(ex) = HttpStatusCode.ProxyAuthenticationRequired Then
+            LastError = "The web proxy did not accept your proxy user ID and password."
+        ElseIf TypeOf ex Is WebException Then
             LastError = "The Dalmevel portal could not be reached. Please check the server address."
         Else
             LastError = ex.Message
@@ -54,9 +86,9 @@ Public Class clsDalmevelWebCalls
     Public Function LogIn(ByVal user As String, ByVal password As String, ByRef server As String) As Boolean
         Addtrace("Entering LogIn")
         Try
-            Dim service As DalmevelPortalUserService = GetService(user, password, server)
-            service.logIn(New LogInRequest())
-            server = service.Url
+            Dim address As String = GetServerURL(server)
+            CallPortal(Function() GetService(user, password, address).logIn(New LogInRequest()))
+            server = address
             _user = user
             _password = password
             _server = server
@@ -71,7 +103,7 @@ Public Class clsDalmevelWebCalls
 
     Public Function HasScheduledRoomFeature(ByVal user As String, ByVal password As String, ByVal server As String) As Boolean
         Try
-            For Each feature As PortalFeature In GetService(user, password, server).getPortalFeatures(Nothing)
+            For Each feature As PortalFeature In CallPortal(Function() GetService(user, password, server).getPortalFeatures(Nothing))
                 If feature.name = "ScheduledRoom" Then Return feature.enable
             Next
         Catch ex As Exception
@@ -82,7 +114,7 @@ Public Class clsDalmevelWebCalls
 
     Public Function GetAccountInfo(ByVal user As String, ByVal password As String, ByVal server As String) As Boolean
         Try
-            Dim account As Entity = GetService(user, password, server).myAccount(New MyAccountRequest()).Entity
+            Dim account As Entity = CallPortal(Function() GetService(user, password, server).myAccount(New MyAccountRequest())).Entity
             _entityID = account.entityID
             EntityExtension = If(account.extension, "")
             RoomURL = If(account.RoomMode.roomURL, "")
@@ -96,7 +128,7 @@ Public Class clsDalmevelWebCalls
 
     Public Sub CreateRoomURL()
         Try
-            GetService(Nothing, Nothing, Nothing).createRoomURL(New CreateRoomURLRequest() With {.roomID = _entityID})
+            CallPortal(Function() GetService(Nothing, Nothing, Nothing).createRoomURL(New CreateRoomURLRequest() With {.roomID = _entityID}))
         Catch ex As Exception
             SetLastError(ex)
         End Try
@@ -104,7 +136,7 @@ Public Class clsDalmevelWebCalls
 
     Public Function GetMeetingBody() As Boolean
         Try
-            BodyText = GetService(Nothing, Nothing, Nothing).getInviteContent(New GetInviteContentRequest() With {.roomID = _entityID}).content
+            BodyText = CallPortal(Function() GetService(Nothing, Nothing, Nothing).getInviteContent(New GetInviteContentRequest() With {.roomID = _entityID})).content
             Return True
         Catch ex As Exception
             SetLastError(ex)
@@ -114,7 +146,7 @@ Public Class clsDalmevelWebCalls
 
     Public Function CreateScheduledRoom(ByVal addPIN As Boolean) As Boolean
         Try
-            BodyText = GetService(Nothing, Nothing, Nothing).createScheduledRoom(New CreateScheduledRoomRequest() With {.setPIN = addPIN}).inviteContent
+            BodyText = CallPortal(Function() GetService(Nothing, Nothing, Nothing).createScheduledRoom(New CreateScheduledRoomRequest() With {.setPIN = addPIN})).inviteContent
             Return True
         Catch ex As Exception
             SetLastError(ex)

@@ -10,19 +10,23 @@ Public MustInherit Class PortalTest
     Protected ReadOnly Portal As PortalStub.Server
     Protected ReadOnly Address As String
 
-    Protected Sub New()
-        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
-        probe.Stop()
-        Portal = PortalStub.Server.Start(port, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "accounts.txt"))
-        Address = "127.0.0.1:" & port
+    Protected Sub New(Optional ByVal host As String = "127.0.0.1")
+        Dim port As Integer = FreePort()
+        Portal = PortalStub.Server.Start(port, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "accounts.txt"), host)
+        Address = host & ":" & port
         Registry.CurrentUser.DeleteSubKeyTree(GetRegistryPath(), False)
     End Sub
 
     ''' <summary>
     ''' Stores an account as the setup wizard does, plus any further settings (name, value pairs).
     ''' </summary>
+    Public Shared Function FreePort() As Integer
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        FreePort = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+    End Function
+
     Protected Sub SaveAccount(ByVal user As String, ByVal password As String, ParamArray settings As Object())
         Dim crypt As New CryptoProvider()
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(GetRegistryPath())
@@ -53,9 +57,9 @@ End Class
 ''' </summary>
 Public Module Dialogs
 
-    Public Function Answer(ByVal match As Func(Of Form, Boolean), ByVal act As Action(Of Form)) As Tasks.Task(Of Form)
+    Public Function Answer(ByVal match As Func(Of Form, Boolean), ByVal act As Action(Of Form), Optional ByVal seconds As Integer = 30) As Tasks.Task(Of Form)
         Return Tasks.Task.Run(Function() As Form
-                                  Dim deadline As DateTime = DateTime.Now.AddSeconds(30)
+                                  Dim deadline As DateTime = DateTime.Now.AddSeconds(seconds)
                                   Do While DateTime.Now < deadline
                                       Dim forms As Form() = {}
                                       Try
@@ -78,8 +82,8 @@ Public Module Dialogs
                               End Function)
     End Function
 
-    Public Function AnswerForm(Of T As Form)(ByVal act As Action(Of T)) As Tasks.Task(Of Form)
-        Return Answer(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)))
+    Public Function AnswerForm(Of T As Form)(ByVal act As Action(Of T), Optional ByVal seconds As Integer = 30) As Tasks.Task(Of Form)
+        Return Answer(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)), seconds)
     End Function
 
     ''' <summary>
