@@ -408,7 +408,7 @@ Public Class ExplorerColWrapper
                 oCalendar = Globals.ThisAddIn.Application.Session.GetDefaultFolder(Outlook.OlDefaultFolders.olFolderCalendar)
                 If Not oCalendar Is Nothing Then
                     olAppointItm = Globals.ThisAddIn.Application.Session.GetDefaultFolder(Outlook.OlDefaultFolders.olFolderCalendar).Items.Add()
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(oCalendar)
+                    If Marshal.IsComObject(oCalendar) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(oCalendar)
                     oCalendar = Nothing
                 Else
                     MsgBox("Schedule Meeting failed. No default calendar folder.", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Dalmevel Extension for Microsoft Outlook")
@@ -449,7 +449,7 @@ Public Class ExplorerColWrapper
 
             Addtrace("Creating new inspector...")
             Dim inspector As Outlook.Inspector = Globals.ThisAddIn.Application.Inspectors.Add(olAppointItm)
-            Marshal.ReleaseComObject(olAppointItm)
+            If Marshal.IsComObject(olAppointItm) Then Marshal.ReleaseComObject(olAppointItm)
             olAppointItm = Nothing
             Addtrace("Showing inspector...")
             inspector.Display()
@@ -553,7 +553,7 @@ Public Class ExplorerColWrapper
                         ' Moves the caret back to the first line after inserting.
                         selection.GoTo(What:=Word.WdGoToItem.wdGoToLine, Which:=Word.WdGoToDirection.wdGoToFirst, Count:=Nothing, Name:=Nothing)
 
-                        Marshal.ReleaseComObject(wordDocument)
+                        If Marshal.IsComObject(wordDocument) Then Marshal.ReleaseComObject(wordDocument)
                         wordDocument = Nothing
 
                     Else

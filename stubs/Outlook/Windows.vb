@@ -1,12 +1,13 @@
 ' Stand-in for Microsoft Outlook's windows (explorers, inspectors, the Options dialog), written for this
 ' add-in: plain WinForms windows over the object model in Outlook.vb.
+Imports System.Runtime.InteropServices
 Imports Microsoft.Office.Core
 Imports OutlookStub
 
 Namespace Microsoft.Office.Interop.Outlook
 
-    ' As in the interop assembly, the methods and the events (Activate, Close) are on two interfaces,
-    ' so that one name can be both.
+    ' As in the interop assembly, the methods and the events (Activate, Close) are on two interfaces, so that
+    ' one name can be both; the CoClass attribute is what lets Visual Basic bind Handles to the event.
     Public Interface _Explorer
         ReadOnly Property Caption As String
         ReadOnly Property CommandBars As CommandBars
@@ -24,6 +25,7 @@ Namespace Microsoft.Office.Interop.Outlook
         Event Close()
     End Interface
 
+    <CoClass(GetType(ExplorerClass))>
     Public Interface Explorer
         Inherits _Explorer, ExplorerEvents_10_Event
     End Interface
@@ -44,6 +46,7 @@ Namespace Microsoft.Office.Interop.Outlook
         Event Close()
     End Interface
 
+    <CoClass(GetType(InspectorClass))>
     Public Interface Inspector
         Inherits _Inspector, InspectorEvents_10_Event
     End Interface
@@ -325,13 +328,13 @@ End Namespace
 
 Namespace OutlookStub
 
-    ' Shows command bars as ToolStrips; a click runs the control's Execute once the click is over.
+    ' Shows the visible bars that have controls as ToolStrips; a click runs the control's Execute once the click is over.
     Friend Module Ui
         Sub ShowBars(host As Panel, bars As CommandBars)
             For Each old In host.Controls.Cast(Of Control)().ToList()
                 old.Dispose()
             Next
-            For Each bar In bars.List.Where(Function(b) b.Visible AndAlso b.Position <> MsoBarPosition.msoBarPopup).Reverse()
+            For Each bar In bars.List.Where(Function(b) b.Visible AndAlso b.Position <> MsoBarPosition.msoBarPopup AndAlso b.Controls.List.Any(Function(c) c.Visible)).Reverse()
                 Dim strip As New ToolStrip With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden}
                 strip.Items.AddRange(Items(bar.Controls, host, False))
                 host.Controls.Add(strip)
@@ -352,13 +355,10 @@ Namespace OutlookStub
                 Dim ctl = control
                 If TypeOf control Is CommandBarPopup Then
                     Dim children = Items(DirectCast(control, CommandBarPopup).Controls, owner, True)
-                    If inMenu Then
-                        item = New ToolStripMenuItem(control.Caption, Nothing, children)
-                    Else
-                        Dim split As New ToolStripSplitButton(control.Caption, Nothing, children)
-                        AddHandler split.ButtonClick, Sub() owner.BeginInvoke(New Action(AddressOf ctl.Execute))
-                        item = split
-                    End If
+                    Dim dropDown As ToolStripDropDownItem = If(inMenu, New ToolStripMenuItem(control.Caption), CType(New ToolStripSplitButton(control.Caption), ToolStripDropDownItem))
+                    dropDown.DropDownItems.AddRange(children) ' Mono's constructors drop them
+                    If Not inMenu Then AddHandler DirectCast(dropDown, ToolStripSplitButton).ButtonClick, Sub() owner.BeginInvoke(New Action(AddressOf ctl.Execute))
+                    item = dropDown
                 Else
                     item = If(inMenu, New ToolStripMenuItem(control.Caption), CType(New ToolStripButton(control.Caption), ToolStripItem))
                     item.Image = DirectCast(control, CommandBarButton).Face
