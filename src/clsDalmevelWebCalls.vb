@@ -39,7 +39,6 @@ Public Class clsDalmevelWebCalls
         Dim service As New DalmevelPortalUserService()
         service.Url = GetServerURL(server)
         service.Credentials = New NetworkCredential(user, password)
-        service.PreAuthenticate = True
         ' The calls go through the system's web proxy.
         service.Proxy = WebRequest.DefaultWebProxy
         If _proxyCredentials Is Nothing AndAlso GetProxyUserID() <> "" Then _proxyCredentials = New NetworkCredential(GetProxyUserID(), GetProxyPassword())

@@ -10,10 +10,10 @@ Public MustInherit Class PortalTest
     Protected ReadOnly Portal As PortalStub.Server
     Protected ReadOnly Address As String
 
-    Protected Sub New(Optional ByVal host As String = "127.0.0.1")
+    Protected Sub New()
         Dim port As Integer = FreePort()
-        Portal = PortalStub.Server.Start(port, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "accounts.txt"), host)
-        Address = host & ":" & port
+        Portal = PortalStub.Server.Start(port, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "accounts.txt"))
+        Address = "127.0.0.1:" & port
         Registry.CurrentUser.DeleteSubKeyTree(GetRegistryPath(), False)
     End Sub
 

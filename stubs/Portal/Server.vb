@@ -18,15 +18,12 @@ Public Class Server
 
     Public Shared Sub Main(args As String())
         Dim file = If(args.Length > 1, args(1), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "accounts.txt"))
-        Dim host = If(args.Length > 2, args(2), "127.0.0.1")
-        Start(Integer.Parse(args(0)), file, host)
-        Console.WriteLine("Dalmevel portal stand-in listening on http://" & host & ":" & args(0) & "/")
+        Start(Integer.Parse(args(0)), file)
+        Console.WriteLine("Dalmevel portal stand-in listening on http://127.0.0.1:" & args(0) & "/")
         Thread.Sleep(Timeout.Infinite)
     End Sub
 
-    ''' host: a name of this machine that resolves to loopback (127.0.0.1 unless given), such as the
-    ''' machine's name, which a web proxy does not skip as it skips loopback addresses.
-    Public Shared Function Start(port As Integer, accountsFile As String, Optional host As String = "127.0.0.1") As Server
+    Public Shared Function Start(port As Integer, accountsFile As String) As Server
         Dim s As New Server()
         Dim lines = File.ReadAllLines(accountsFile)
         For i = 0 To lines.Length - 1
@@ -36,7 +33,7 @@ Public Class Server
                 .DisplayName = f(2), .Extension = f(3), .RoomURL = f(4), .PIN = f(5),
                 .Scheduled = f(6).Trim().ToLowerInvariant() = "yes"})
         Next
-        s.listener.Prefixes.Add("http://" & host & ":" & port & "/")
+        s.listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
         s.listener.Start()
         Dim t As New Thread(AddressOf s.Serve) With {.IsBackground = True}
         t.Start()
