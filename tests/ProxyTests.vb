@@ -12,10 +12,11 @@ Public Class ProxyTests
     Private ReadOnly proxy As Process
     Private ReadOnly systemProxy As IWebProxy = WebRequest.DefaultWebProxy
     Private ReadOnly ProxiedAddress As String
+    Private ReadOnly folder As String
 
     Public Sub New()
         Dim port As Integer = FreePort()
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "lanvinor-proxy-" & port)
+        folder = IO.Path.Combine(IO.Path.GetTempPath(), "lanvinor-proxy-" & port)
         IO.Directory.CreateDirectory(folder)
         Process.Start("chmod", "777 " & folder).WaitForExit()
         Process.Start("htpasswd", "-bc " & folder & "/users proxyuser proxy-pw").WaitForExit()
@@ -45,6 +46,7 @@ Public Class ProxyTests
         WebRequest.DefaultWebProxy = systemProxy
         proxy.Kill()
         proxy.WaitForExit()
+        IO.Directory.Delete(folder, True)
         MyBase.Dispose()
     End Sub
 
