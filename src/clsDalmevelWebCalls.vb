@@ -74,7 +74,7 @@ Public Class clsDalmevelWebCalls
         If StatusOf(ex) = HttpStatusCode.Unauthorized Then
             LastError = "Authentication failed. Please check your user name and password."
         ElseIf StatusOf(ex) = HttpStatusCode.ProxyAuthenticationRequired Then
-            LastError = "The web proxy did not accept your proxy user ID and password."
+            LastError = "The web proxy requires a valid proxy user ID and password."
         ElseIf TypeOf ex Is WebException Then
             LastError = "The Dalmevel portal could not be reached. Please check the server address."
         Else
