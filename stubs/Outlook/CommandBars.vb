@@ -130,8 +130,7 @@ Namespace Microsoft.Office.Core
     End Class
 
     Public Class CommandBarControls
-        Implements IEnumerable
-        Friend ReadOnly List As New List(Of CommandBarControl)
+        Inherits Microsoft.Office.Interop.Outlook.OlList(Of CommandBarControl)
         Friend ReadOnly Bar As CommandBar ' the bar the controls (or their popup) stand on
 
         Friend Sub New(bar As CommandBar)
@@ -150,22 +149,6 @@ Namespace Microsoft.Office.Core
             List.Insert(If(CommandBars.Given(Before), Math.Min(CInt(Before) - 1, List.Count), List.Count), control)
             Bar.Bars.Notify()
             Return control
-        End Function
-
-        Default Public ReadOnly Property Item(Index As Object) As CommandBarControl
-            Get
-                Return List(CInt(Index) - 1)
-            End Get
-        End Property
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return List.Count
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return List.ToArray().GetEnumerator()
         End Function
 
         Friend Function Find(type As Object, id As Object, tag As Object, visible As Object, recursive As Boolean) As CommandBarControl

@@ -95,7 +95,7 @@ Namespace Microsoft.Office.Interop.Outlook
         End Sub
     End Class
 
-    ' The collections of this object model: Count, 1-based Item, For Each.
+    ' The collections of these object models (Outlook, command bars, Word): Count, 1-based Item, For Each.
     Public MustInherit Class OlList(Of T)
         Implements IEnumerable
         Friend ReadOnly List As New List(Of T)

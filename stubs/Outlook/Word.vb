@@ -103,8 +103,7 @@ Namespace Microsoft.Office.Interop.Word
     End Class
 
     Public Class Hyperlinks
-        Implements IEnumerable
-        Friend ReadOnly List As New List(Of Hyperlink)
+        Inherits Microsoft.Office.Interop.Outlook.OlList(Of Hyperlink)
         Private ReadOnly Doc As Document
 
         Friend Sub New(doc As Document)
@@ -120,22 +119,6 @@ Namespace Microsoft.Office.Interop.Word
             List.Add(link)
             Doc.Caret = at + text.Length
             Return link
-        End Function
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return List.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(Index As Object) As Hyperlink
-            Get
-                Return List(CInt(Index) - 1)
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return List.GetEnumerator()
         End Function
     End Class
 
