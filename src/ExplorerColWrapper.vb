@@ -458,7 +458,7 @@ Public Class ExplorerColWrapper
             ' unsaved appointment.
             ScheduleDalmevelMeeting(inspector, True)
 
-            Marshal.ReleaseComObject(inspector)
+            If Marshal.IsComObject(inspector) Then Marshal.ReleaseComObject(inspector)
             inspector = Nothing
 
             Addtrace("Exiting CreateDalmevelMeeting")
@@ -563,7 +563,7 @@ Public Class ExplorerColWrapper
                     End If
 
                     safeInspector.FocusEditor()
-                    Marshal.ReleaseComObject(safeInspector)
+                    If Marshal.IsComObject(safeInspector) Then Marshal.ReleaseComObject(safeInspector)
                     safeInspector = Nothing
 
                 End If

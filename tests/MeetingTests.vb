@@ -33,6 +33,10 @@ Public Class MeetingTests
         Assert.Equal(roomURL, document.Hyperlinks(1).Address)
         Assert.Equal(0, document.Application.Selection.Range.Start)
         Assert.Equal(1, App.Inspectors.Count)
+        Dim trace As String = TraceSinceStart()
+        Assert.Contains("Exiting ScheduleDalmevelMeeting", trace)
+        Assert.Contains("Exiting CreateDalmevelMeeting", trace)
+        Assert.DoesNotContain("Exception in", trace)
     End Sub
 
     <Fact>
@@ -101,6 +105,9 @@ Public Class InsertInfoTests
         Dim item As Object = Folder(kind).Items(1)
         InsertButton(Open(item), bar).Execute()
         Assert.Contains("key=Ab12Cd34", CStr(item.Body))
+        Dim trace As String = TraceSinceStart()
+        Assert.Contains("Exiting ScheduleDalmevelMeeting", trace)
+        Assert.DoesNotContain("Exception in", trace)
     End Sub
 
     <Fact>

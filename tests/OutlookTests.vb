@@ -10,10 +10,17 @@ Public MustInherit Class OutlookTest
     Inherits PortalTest
 
     Protected App As Outlook.Application
+    Private traceStart As Integer
 
     Protected Function Start(Optional ByVal wordEditor As Boolean = True) As Outlook.Explorer
+        traceStart = If(IO.File.Exists(TraceFile), IO.File.ReadAllText(TraceFile).Length, 0)
         App = OutlookStub.Host.Launch(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "mailbox.xml"), wordEditor)
         Return App.ActiveExplorer()
+    End Function
+
+    ''' <summary>The trace lines written since Start.</summary>
+    Protected Function TraceSinceStart() As String
+        Return IO.File.ReadAllText(TraceFile).Substring(traceStart)
     End Function
 
     Protected Function Folder(ByVal kind As Outlook.OlDefaultFolders) As Outlook.MAPIFolder
