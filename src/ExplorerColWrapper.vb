@@ -28,8 +28,8 @@ Public Class ExplorerColWrapper
     Private IgnoreCommandbarsChanges As Boolean
 
     ''' <summary>
-    ''' Shared by every explorer wrapper and written by the wait-dialog thread. The last value stays
-    ''' until the next meeting overwrites it.
+    ''' Shared by every explorer wrapper and written by the wait-dialog thread, which resets the
+    ''' result to Cancel before each meeting.
     ''' </summary>
     Private Shared WaitDlgResult As DialogResult = Windows.Forms.DialogResult.Cancel
     Private Shared InviteText As String = String.Empty
@@ -171,8 +171,9 @@ Public Class ExplorerColWrapper
 
     ' Context menu item will be added to Context menu, when it will be updated
     Private Sub myAllCommandbars_OnUpdate() Handles AllCommandbars.OnUpdate
-        ' OnUpdate fires on any commandbar change, so the context menu is looked up and checked
-        ' every time.
+        ' OnUpdate fires on any commandbar change, this class's own included, which are ignored
+        ' while ChangingBar has the bar open; otherwise the context menu is looked up and checked.
+        If IgnoreCommandbarsChanges Then Exit Sub
         Dim ContextMenu As CommandBar = AllCommandbars.Item("Context Menu")
         If Not ContextMenu Is Nothing Then
             AddContextButton(ContextMenu, "Meet via Dalmevel")
@@ -186,7 +187,7 @@ Public Class ExplorerColWrapper
         Dim newDalmevelMeetingButton As CommandBarButton = ContextMenu.FindControl(MsoControlType.msoControlButton, , "NewDalmevelMeeting")
 
         If newDalmevelMeetingButton Is Nothing Then
-            'We will be changing the Bar and triggering its OnUpdate event, which we can use to recursively add the control
+            'We will be changing the Bar and triggering its OnUpdate event, which is ignored until the bar is restored
             ChangingBar(ContextMenu, False)
             'Have we already added the button
             Dim newDalmevelMeetingBarControl As CommandBarControl = ContextMenu.FindControl(, , "NewDalmevelMeeting")
@@ -196,6 +197,7 @@ Public Class ExplorerColWrapper
                 With newDalmevelMeetingButton
                     .Style = MsoButtonStyle.msoButtonIconAndCaption
                     .Caption = title
+                    .Tag = "NewDalmevelMeeting"
                     .Priority = 1
                     .Picture = getImage()
                     .Mask = getMask()
@@ -586,6 +588,7 @@ Public Class ExplorerColWrapper
 
         Try
             Addtrace("Entering WaitDlgThreadProc")
+            WaitDlgResult = DialogResult.Cancel
 
             waitDlg = New frmWaitDialog("Creating Dalmevel meeting...")
 

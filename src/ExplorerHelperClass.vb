@@ -1,12 +1,12 @@
 Imports Microsoft.Office.Interop.Outlook
 
 ''' <summary>
-''' Tracks open Outlook explorers in a list shared by all instances, keyed by a counter held per
-''' instance.
+''' Tracks open Outlook explorers in a list shared by all instances, keyed by a counter that is
+''' shared too.
 ''' </summary>
 Public Class ExplorerHelperClass
 
-    Private intID As Integer
+    Private Shared intID As Integer
     Public Shared ExplorerList As ExplorerWrapperCollection = New ExplorerWrapperCollection()
 
 

@@ -133,6 +133,7 @@ Public Class InspectorWrapper
                             .Picture = ExplorerColWrapper.getImage()
                             .Mask = ExplorerColWrapper.getMask()
                             .Caption = "Insert Dalmevel Meeting Info"
+                            .Tag = "Dalmevel" & _intID
                             .BeginGroup = True
                             .Visible = True
                             .Enabled = True

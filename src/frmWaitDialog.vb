@@ -125,7 +125,7 @@ Public Class frmWaitDialog
                         preferredRoomLink = subKey.GetValue("roomLink", "").ToString()
                         preferredRoomPIN = subKey.GetValue("roomPIN", "").ToString()
                         preferredRoomExtension = subKey.GetValue("roomExtension", "").ToString()
-                        subKey.GetValue("ServerActual", "").ToString()
+                        strServerActual = subKey.GetValue("ServerActual", "").ToString()
 
                         If String.IsNullOrEmpty(strServerActual) Then
                             strServerActual = GetServerURL(Nothing)

@@ -57,6 +57,10 @@ Public Class ExplorerTests
     Private Sub AssertButtons(ByVal explorer As Outlook.Explorer)
         Assert.NotNull(Control(explorer.CommandBars("Dalmevel").Controls, "Meet via Dalmevel"))
         Assert.NotNull(Control(NewMenu(explorer).Controls, "New Dalmevel Meeting"))
+        ' Each change to a bar raises OnUpdate, which must find the context button already there.
+        explorer.CommandBars("Dalmevel").Visible = True
+        explorer.CommandBars("Dalmevel").Visible = True
+        Assert.Single(explorer.CommandBars("Context Menu").Controls.Cast(Of CommandBarControl)().Where(Function(c) c.Caption = "Meet via Dalmevel"))
         Using menu As ContextMenuStrip = DirectCast(explorer, Outlook.ExplorerClass).ShowContextMenu()
             Assert.Contains("Meet via Dalmevel", menu.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text))
         End Using
@@ -76,6 +80,16 @@ Public Class ExplorerTests
         AssertButtons(second)
         Assert.Equal(count + 1, ExplorerHelperClass.ExplorerList.Count)
         second.Close()
+        Assert.Equal(count, ExplorerHelperClass.ExplorerList.Count)
+    End Sub
+
+    <Fact>
+    Public Sub A_second_start_in_the_same_process_tracks_its_explorer_beside_the_first()
+        Dim first As Outlook.Explorer = Start()
+        Dim count As Integer = ExplorerHelperClass.ExplorerList.Count
+        Start()
+        Assert.Equal(count + 1, ExplorerHelperClass.ExplorerList.Count)
+        first.Close()
         Assert.Equal(count, ExplorerHelperClass.ExplorerList.Count)
     End Sub
 

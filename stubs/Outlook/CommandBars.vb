@@ -83,8 +83,10 @@ Namespace Microsoft.Office.Core
             RaiseEvent OnUpdate()
         End Sub
 
+        ' Every change to a bar or control of these bars: the window redraws them and add-ins hear OnUpdate.
         Friend Sub Notify()
             If Changed IsNot Nothing Then Changed()
+            RaiseEvent OnUpdate()
         End Sub
 
         Friend Shared Function Given(value As Object) As Boolean
