@@ -11,8 +11,7 @@ Friend Class ConvertImage
     Public Shared Function Convert(ByVal Image As Image) As stdole.IPictureDisp
         ' Converts to an IPicture, then casts it to the IPictureDisp interface that the caller
         ' receives.
-        Dim pic As stdole.IPictureDisp = DirectCast(GetIPictureFromPicture(Image), stdole.IPictureDisp)
-        Return pic
+        Return DirectCast(GetIPictureFromPicture(Image), stdole.IPictureDisp)
     End Function
 
 
