@@ -363,21 +363,21 @@ Public Class ExplorerColWrapper
 
             Addtrace("Getting ActiveExplorer...")
             Dim olAppointItm As Outlook.AppointmentItem = Nothing
-            Dim oApp As Outlook.Explorer = Globals.ThisAddIn.Application.ActiveExplorer()
+            Dim activeExplorer As Outlook.Explorer = Globals.ThisAddIn.Application.ActiveExplorer()
 
             Try
                 ' Only a calendar folder is used as the target. Any other folder falls through to
                 ' the default calendar below.
-                If Not oApp Is Nothing AndAlso oApp.CurrentFolder.DefaultItemType = Outlook.OlItemType.olAppointmentItem Then
+                If Not activeExplorer Is Nothing AndAlso activeExplorer.CurrentFolder.DefaultItemType = Outlook.OlItemType.olAppointmentItem Then
 
                     Addtrace("Current Folder type is Calendar. Creating new item...")
-                    olAppointItm = oApp.CurrentFolder.Items.Add()
+                    olAppointItm = activeExplorer.CurrentFolder.Items.Add()
 
                     'get the selected date and time from the calendar app into appoitment item
                     Addtrace("Setting selected date/time into appointment...")
                     Dim currCalendarControl As CommandBarControl
 
-                    currCalendarControl = oApp.CommandBars.FindControl(, 1106)
+                    currCalendarControl = activeExplorer.CommandBars.FindControl(, 1106)
                     If Not currCalendarControl Is Nothing Then
                         ' Reads the start and end from the item of the inspector that is active
                         ' after Execute, then discards that item. If ActiveInspector is Nothing,
@@ -538,10 +538,10 @@ Public Class ExplorerColWrapper
                         If linkMatches.Count > 0 Then
 
                             For Each m As Match In linkMatches
-                                Dim text1 As String = InviteText.Substring(0, InviteText.IndexOf(m.Value))
-                                InviteText = InviteText.Substring(text1.Length)
+                                Dim textBeforeLink As String = InviteText.Substring(0, InviteText.IndexOf(m.Value))
+                                InviteText = InviteText.Substring(textBeforeLink.Length)
                                 InviteText = InviteText.Substring(m.Value.Length)
-                                selection.TypeText(text1)
+                                selection.TypeText(textBeforeLink)
 
                                 wordDocument.Hyperlinks.Add(Anchor:=selection.Range, Address:=m.Value, SubAddress:="", ScreenTip:="", TextToDisplay:=m.Value, Target:="")
                             Next
