@@ -47,7 +47,7 @@ Public Class frmWaitDialog
     ''' ShowErrorMessage. Exceptions are traced and swallowed because an unhandled exception on a
     ''' pool thread ends the process.
     ''' </summary>
-    Public Shared Sub GetInviteTextThreadProc(ByVal stateInfo As [Object])
+    Public Shared Sub GetInviteTextThreadProc(ByVal stateInfo As Object)
 
         Try
             Addtrace("Entering GetInviteTextThreadProc")
